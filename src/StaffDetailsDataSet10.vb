@@ -1,0 +1,6 @@
+Partial Class StaffDetailsDataSet10
+    Partial Public Class DeductionsDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class frmDetails
+    Inherits System.Windows.Forms.Form
+
+End Class
