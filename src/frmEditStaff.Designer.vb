@@ -29,7 +29,7 @@ Partial Class frmEditStaff
         Me.NameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DesignationDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.NewStaffBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.StaffDetailsDataSet17 = New WindowsApplication1.StaffDetailsDataSet17()
+        Me.StaffDetailsDataSet17 = New WindowsApplication1.StaffDetailsDataSet2()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.btnBack = New System.Windows.Forms.Button()
         Me.btnClear = New System.Windows.Forms.Button()
@@ -40,7 +40,7 @@ Partial Class frmEditStaff
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.cboDesi = New System.Windows.Forms.ComboBox()
-        Me.NewStaffTableAdapter = New WindowsApplication1.StaffDetailsDataSet17TableAdapters.NewStaffTableAdapter()
+        Me.NewStaffTableAdapter = New WindowsApplication1.StaffDetailsDataSet2TableAdapters.NewStaffTableAdapter()
         CType(Me.dgvNewStaff, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NewStaffBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.StaffDetailsDataSet17, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -264,9 +264,9 @@ Partial Class frmEditStaff
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents cboDesi As System.Windows.Forms.ComboBox
-    Friend WithEvents StaffDetailsDataSet17 As WindowsApplication1.StaffDetailsDataSet17
+    Friend WithEvents StaffDetailsDataSet17 As WindowsApplication1.StaffDetailsDataSet2
     Friend WithEvents NewStaffBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents NewStaffTableAdapter As WindowsApplication1.StaffDetailsDataSet17TableAdapters.NewStaffTableAdapter
+    Friend WithEvents NewStaffTableAdapter As WindowsApplication1.StaffDetailsDataSet2TableAdapters.NewStaffTableAdapter
     Friend WithEvents IdDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents NameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DesignationDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -30,8 +30,8 @@ Partial Class frmScales
         Me.ScalesOfPay2004DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.RevisedScalesOfPay2009DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ScalesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.StaffDetailsDataSet1 = New WindowsApplication1.StaffDetailsDataSet1()
-        Me.ScalesTableAdapter = New WindowsApplication1.StaffDetailsDataSet1TableAdapters.ScalesTableAdapter()
+        Me.StaffDetailsDataSet1 = New WindowsApplication1.StaffDetailsDataSet2()
+        Me.ScalesTableAdapter = New WindowsApplication1.StaffDetailsDataSet2TableAdapters.ScalesTableAdapter()
         Me.btnClose = New System.Windows.Forms.Button()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ScalesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -144,9 +144,9 @@ Partial Class frmScales
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
-    Friend WithEvents StaffDetailsDataSet1 As WindowsApplication1.StaffDetailsDataSet1
+    Friend WithEvents StaffDetailsDataSet1 As WindowsApplication1.StaffDetailsDataSet2
     Friend WithEvents ScalesBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents ScalesTableAdapter As WindowsApplication1.StaffDetailsDataSet1TableAdapters.ScalesTableAdapter
+    Friend WithEvents ScalesTableAdapter As WindowsApplication1.StaffDetailsDataSet2TableAdapters.ScalesTableAdapter
     Friend WithEvents SlNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ScalesOfPay2004DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents RevisedScalesOfPay2009DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -91,7 +91,7 @@ Public Class frmStart
         frmDetails.ShowDialog()
     End Sub
     Private Sub NewScalesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewScalesToolStripMenuItem.Click
-        frmScale.ShowDialog()
+        frmScales.ShowDialog()
     End Sub
     Private Sub MasterScaleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MasterScaleToolStripMenuItem.Click
         frmMasterScale.ShowDialog()

@@ -44,7 +44,7 @@ Partial Class frmViewPersonal2
         Me.Personal25DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.PersonalBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.StaffDetailsDataSet5 = New WindowsApplication1.StaffDetailsDataSet5
-        Me.StaffDetailsDataSet = New WindowsApplication1.StaffDetailsDataSet
+        Me.StaffDetailsDataSet = New WindowsApplication1.StaffDetailsDataSet2
         Me.StaffDetailsDataSetBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.PersonalTableAdapter = New WindowsApplication1.StaffDetailsDataSet5TableAdapters.PersonalTableAdapter
         Me.Button1 = New System.Windows.Forms.Button
@@ -299,7 +299,7 @@ Partial Class frmViewPersonal2
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents StaffDetailsDataSetBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents StaffDetailsDataSet As WindowsApplication1.StaffDetailsDataSet
+    Friend WithEvents StaffDetailsDataSet As WindowsApplication1.StaffDetailsDataSet2
     Friend WithEvents StaffDetailsDataSet5 As WindowsApplication1.StaffDetailsDataSet5
     Friend WithEvents PersonalBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents PersonalTableAdapter As WindowsApplication1.StaffDetailsDataSet5TableAdapters.PersonalTableAdapter
