@@ -152,3 +152,23 @@ Namespace StaffDetailsDataSet2TableAdapters
         End Function
     End Class
 End Namespace
+
+Namespace StaffDetailsDataSet21TableAdapters
+    Public Class UsernameTableAdapter
+        Inherits StaffDetailsTableAdapter
+
+        Public Function Fill(ByVal dataTable As StaffDetailsDataSet21.UsernameDataTable) As Integer
+            Return FillTable(dataTable)
+        End Function
+    End Class
+End Namespace
+
+Namespace StaffDetailsDataSet22TableAdapters
+    Public Class UsernameTableAdapter
+        Inherits StaffDetailsTableAdapter
+
+        Public Function Fill(ByVal dataTable As StaffDetailsDataSet22.UsernameDataTable) As Integer
+            Return FillTable(dataTable)
+        End Function
+    End Class
+End Namespace
