@@ -5,14 +5,16 @@ Public MustInherit Class StaffDetailsTableAdapter
 
     Public Property ClearBeforeFill As Boolean = True
 
-    Protected Function FillTable(ByVal dataTable As DataTable) As Integer
+    ' columnList, when given, is read in place of the typed table's own column names.
+    Protected Function FillTable(ByVal dataTable As DataTable, Optional ByVal columnList As String = Nothing) As Integer
         If ClearBeforeFill Then dataTable.Clear()
         Dim columns As New List(Of String)
         For Each column As DataColumn In dataTable.Columns
             columns.Add("[" & column.ColumnName & "]")
         Next
+        If columnList Is Nothing Then columnList = String.Join(", ", columns)
         Dim connection As New System.Data.OleDb.OleDbConnection(My.Settings.StaffDetailsConnectionString)
-        Dim adapter As New System.Data.OleDb.OleDbDataAdapter("select " & String.Join(", ", columns) & " from [" & dataTable.TableName & "]", connection)
+        Dim adapter As New System.Data.OleDb.OleDbDataAdapter("select " & columnList & " from [" & dataTable.TableName & "]", connection)
         Return adapter.Fill(dataTable)
     End Function
 End Class
@@ -131,8 +133,9 @@ Namespace StaffDetailsDataSet2TableAdapters
     Public Class NewStaffTableAdapter
         Inherits StaffDetailsTableAdapter
 
+        ' The typed table names NewStaff's Id column SlNo.
         Public Function Fill(ByVal dataTable As StaffDetailsDataSet2.NewStaffDataTable) As Integer
-            Return FillTable(dataTable)
+            Return FillTable(dataTable, "[Id] as [SlNo], [Name], [Designation]")
         End Function
     End Class
 
