@@ -43,4 +43,54 @@ Public Class StaffTests
                           Assert.That(f.dgvNewStaff.Rows.Count, [Is].EqualTo(0))
                       End Sub)
     End Sub
+
+    <Test>
+    Public Sub DeleteMovesTheStaffToDelStaffAndKeepsTheDetails()
+        Ui.Query("insert into Personal (Id, Name) values(?,?)", 2, "SITA")
+        Ui.Answer = DialogResult.Yes
+        Dim f = App.Forms.frmDelStaff
+        Ui.WithDialog(f, Sub() App.Forms.frmStart.mnuDeleteStaff.PerformClick(),
+                      Sub()
+                          f.txtSlNo.Text = "2"
+                          Assert.That({f.txtName.Text, f.cboDesi.Text}, [Is].EqualTo({"SITA", "Research Officer"}))
+                          Assert.That(f.txtName.Enabled Or f.cboDesi.Enabled, [Is].False)
+                          f.btnDelete.PerformClick()
+                          Assert.That(Ui.Messages.Single(), Does.Contain("Delete"))
+                          Assert.That(Names(f.dgvNewStaff), [Is].EqualTo({"RAMAN"}))
+                          Assert.That(f.btnDelete.Enabled, [Is].False)
+                      End Sub)
+        Assert.That(Ui.Query("select * from NewStaff").Rows.Count, [Is].EqualTo(1))
+        Assert.That(Ui.Query("select * from DelStaff").Rows(0).ItemArray, [Is].EqualTo({2, "SITA", "Research Officer"}))
+        Assert.That(Ui.Query("select * from Personal where Id=2").Rows.Count, [Is].EqualTo(1))
+    End Sub
+
+    <Test>
+    Public Sub RestoreMovesTheStaffBack()
+        Ui.Query("insert into DelStaff values(?,?,?)", 3, "GOPI", "Typist")
+        Dim f = App.Forms.frmRestoreStaff
+        Ui.WithDialog(f, Sub() App.Forms.frmStart.mnuRestoreStaff.PerformClick(),
+                      Sub()
+                          Assert.That(Names(f.dgvDelStaff), [Is].EqualTo({"GOPI"}))
+                          f.txtSlNo.Text = "3"
+                          Assert.That(f.txtName.Text, [Is].EqualTo("GOPI"))
+                          f.btnRestore.PerformClick()
+                          Assert.That(f.dgvDelStaff.Rows.Count, [Is].EqualTo(0))
+                      End Sub)
+        Assert.That(Ui.Query("select * from NewStaff where Id=3").Rows(0).ItemArray, [Is].EqualTo({3, "GOPI", "Typist"}))
+        Assert.That(Ui.Query("select * from DelStaff").Rows.Count, [Is].EqualTo(0))
+    End Sub
+
+    <Test>
+    Public Sub UnknownIdKeepsDeleteAndRestoreDisabled()
+        Ui.WithDialog(App.Forms.frmDelStaff, Sub() App.Forms.frmStart.mnuDeleteStaff.PerformClick(),
+                      Sub()
+                          App.Forms.frmDelStaff.txtSlNo.Text = "9"
+                          Assert.That(App.Forms.frmDelStaff.btnDelete.Enabled, [Is].False)
+                      End Sub)
+        Ui.WithDialog(App.Forms.frmRestoreStaff, Sub() App.Forms.frmStart.mnuRestoreStaff.PerformClick(),
+                      Sub()
+                          App.Forms.frmRestoreStaff.txtSlNo.Text = "1"
+                          Assert.That(App.Forms.frmRestoreStaff.btnRestore.Enabled, [Is].False)
+                      End Sub)
+    End Sub
 End Class

@@ -1,0 +1,91 @@
+Imports System.Data.OleDb
+Public Class frmRestoreStaff
+
+    ''' <summary>
+    ''' One connection is shared by every handler. Each handler must close it before returning,
+    ''' because opening an already open connection throws.
+    ''' </summary>
+    Dim con As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Zendatix\Staff Details\StaffDetails.mdb")
+    Dim cmd As New OleDbCommand
+    Dim dr As OleDbDataReader
+    Private Sub frmRestoreStaff_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        txtSlNo.Focus()
+
+    End Sub
+
+    Private Sub frmRestoreStaff_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        cboDesi.Text = "--- Select ---"
+        con.Open()
+        cmd.Connection = con
+        Dim da As New OleDbDataAdapter("select * from delstaff", con)
+        Dim ds As DataSet = New DataSet
+        da.Fill(ds)
+        dgvDelStaff.DataSource = ds.Tables(0)
+        con.Close()
+        txtSlNo.Focus()
+
+    End Sub
+
+    Private Sub btnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
+        Me.Close()
+    End Sub
+
+    Private Sub txtSlNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSlNo.KeyPress
+        ' Only digits 0 to 9 (codes 48 to 57) and backspace (8) get through, so typed input stays
+        ' parseable by CInt.
+        If ((e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And e.KeyChar <> Chr(8)) Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txtSlNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSlNo.TextChanged
+        ' Restore is enabled only while the ID is in DelStaff.
+        If txtSlNo.Text <> "" Then
+            con.Open()
+            cmd.Connection = con
+            cmd.Parameters.Clear()
+            cmd.CommandText = "select * from delstaff where id=?"
+            cmd.Parameters.AddWithValue("?", CInt(txtSlNo.Text))
+            dr = cmd.ExecuteReader()
+            If (dr.Read()) Then
+                txtName.Text = CStr(dr("name"))
+                cboDesi.Text = CStr(dr("designation"))
+                btnRestore.Enabled = True
+                dr.Close()
+                con.Close()
+            Else
+                dr.Close()
+                con.Close()
+                txtName.Text = ""
+                cboDesi.Text = "--- Select ---"
+                btnRestore.Enabled = False
+            End If
+        Else
+            txtName.Text = ""
+            cboDesi.Text = "--- Select ---"
+            btnRestore.Enabled = False
+        End If
+
+    End Sub
+
+    Private Sub btnRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRestore.Click
+        con.Open()
+        cmd.Connection = con
+        cmd.Parameters.Clear()
+        cmd.Parameters.AddWithValue("?", CInt(txtSlNo.Text))
+        cmd.CommandText = "insert into NewStaff select * from DelStaff where Id=?"
+        cmd.ExecuteNonQuery()
+        cmd.CommandText = "delete from DelStaff where Id=?"
+        cmd.ExecuteNonQuery()
+        cmd.Parameters.Clear()
+        'DataBind to the Grid
+        Dim da As New OleDbDataAdapter("select * from delstaff", con)
+        Dim ds As DataSet = New DataSet
+        da.Fill(ds)
+        dgvDelStaff.DataSource = ds.Tables(0)
+        con.Close()
+        ' The ID is gone from DelStaff, so clearing it also disables Restore.
+        txtSlNo.Text = ""
+        txtSlNo.Focus()
+    End Sub
+End Class
