@@ -81,6 +81,22 @@ Public Class StaffTests
     End Sub
 
     <Test>
+    Public Sub OfficeNameIsSavedAndBecomesTheHeading()
+        Dim f = App.Forms.frmOfficeName
+        For Each name In {"TALUK OFFICE", "DISTRICT OFFICE"}
+            Ui.WithDialog(f, Sub() App.Forms.frmStart.ToolStripMenuItem1.PerformClick(),
+                          Sub()
+                              f.txtName.Text = name
+                              f.btnSave.PerformClick()
+                          End Sub)
+            ' frmStart is activated again as the dialog closes (done here by hand: Xvfb has no window manager).
+            GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(App.Forms.frmStart, {EventArgs.Empty})
+            Assert.That(App.Forms.frmStart.lblofficeName.Text, [Is].EqualTo(name))
+        Next
+        Assert.That(Ui.Query("select * from OfficeName").Rows.Cast(Of DataRow)().Select(Function(r) r.ItemArray), [Is].EqualTo({New Object() {1, "DISTRICT OFFICE"}}))
+    End Sub
+
+    <Test>
     Public Sub UnknownIdKeepsDeleteAndRestoreDisabled()
         Ui.WithDialog(App.Forms.frmDelStaff, Sub() App.Forms.frmStart.mnuDeleteStaff.PerformClick(),
                       Sub()
@@ -91,6 +107,18 @@ Public Class StaffTests
                       Sub()
                           App.Forms.frmRestoreStaff.txtSlNo.Text = "1"
                           Assert.That(App.Forms.frmRestoreStaff.btnRestore.Enabled, [Is].False)
+                      End Sub)
+    End Sub
+
+    <Test>
+    Public Sub EmptyOfficeNameKeepsSaveDisabled()
+        Ui.Query("insert into OfficeName values(?,?)", 1, "TALUK OFFICE")
+        Dim f = App.Forms.frmOfficeName
+        Ui.WithDialog(f, Sub() App.Forms.frmStart.ToolStripMenuItem1.PerformClick(),
+                      Sub()
+                          Assert.That({f.txtName.Text, f.btnSave.Enabled}, [Is].EqualTo({"TALUK OFFICE", True}))
+                          f.txtName.Text = ""
+                          Assert.That(f.btnSave.Enabled, [Is].False)
                       End Sub)
     End Sub
 End Class
