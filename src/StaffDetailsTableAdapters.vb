@@ -131,8 +131,12 @@ Namespace StaffDetailsDataSet2TableAdapters
     Public Class NewStaffTableAdapter
         Inherits StaffDetailsTableAdapter
 
+        ' This typed table names the key column SlNo; the database and the forms' own queries
+        ' name it Id.
         Public Function Fill(ByVal dataTable As StaffDetailsDataSet2.NewStaffDataTable) As Integer
-            Return FillTable(dataTable)
+            If ClearBeforeFill Then dataTable.Clear()
+            Dim adapter As New System.Data.OleDb.OleDbDataAdapter("select [Id] as [SlNo], [Name], [Designation] from [NewStaff]", New System.Data.OleDb.OleDbConnection(My.Settings.StaffDetailsConnectionString))
+            Return adapter.Fill(dataTable)
         End Function
     End Class
 
