@@ -527,11 +527,6 @@ Public Class frmAddBills
         'Last Second Slno2 Updation---GOOD JOB
         con.Open()
         cmd.Connection = con
-        cmd.CommandText = "select * from billdetails"
-        dr = cmd.ExecuteReader
-        'EXIT FROM RECORDS-
-        If dr.Read = True Then
-            dr.Close()
             ' Slno_check Finding valid entry for editing
             cmd.Connection = con
             cmd.CommandText = "select * from billdetails where year=? and slno2=?"
@@ -632,9 +627,5 @@ Public Class frmAddBills
             dgvBillDetails.DataSource = ds.Tables(0)
             con.Close()
             '-----------------------------------------
-        Else
-            dr.Close()
-            con.Close()
-        End If
     End Sub
 End Class
