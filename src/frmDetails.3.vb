@@ -23,11 +23,11 @@ Partial Public Class frmDetails
 
     End Sub
 
-    Private Sub frmDetails_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmDetails_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.txtId.Focus()
 
     End Sub
-    Private Sub frmDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This loads the whole Service table into the dataset, not just one employee's rows.
         Me.ServiceTableAdapter.Fill(Me.StaffDetailsDataSet3.Service)
         txtId.Focus()

@@ -105,12 +105,12 @@ Partial Public Class frmDetails
     ''' one method stays open, and the next method that uses it sees whatever state the last one
     ''' left.
     ''' </summary>
-    Private con As OleDbConnection
+    Private con As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Zendatix\Staff Details\StaffDetails.mdb")
     ''' <summary>
     ''' OleDb binds parameters by position, not by name, so parameters must be added in the same
     ''' order as the ? marks in the command text.
     ''' </summary>
-    Private cmd As OleDbCommand
+    Private cmd As New OleDbCommand
     ''' <summary>
     ''' While an OleDbDataReader is open, its connection cannot run another command, so dr must be
     ''' closed before cmd or con is used again.
