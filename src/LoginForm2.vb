@@ -45,6 +45,12 @@ Public Class LoginForm2
         End If
     End Sub
 
+    Private Sub LoginForm2_VisibleChanged(sender As Object, e As System.EventArgs) Handles Me.VisibleChanged
+        ' Log Out shows this form again as a dialog; Mono leaves a form that was shown before
+        ' disabled when it comes back that way.
+        If Me.Visible Then Me.Enabled = True
+    End Sub
+
     Private Sub btnCancel_Click(sender As System.Object, e As System.EventArgs) Handles btnCancel.Click
         End
     End Sub

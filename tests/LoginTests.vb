@@ -50,6 +50,25 @@ Public Class LoginTests
     End Sub
 
     <Test>
+    Public Sub LogOutLogsInAgainAsAnotherUser()
+        Ui.Query("insert into Username values(?,?,?)", 2, "clerk", "pw")
+        LogIn("admin", "admin")
+        Dim dialog = App.Forms.LoginForm2
+        Ui.WithDialog(dialog, Sub() App.Forms.frmStart.LogOutToolStripMenuItem.PerformClick(),
+                      Sub()
+                          dialog.txtName.Text = "clerk"
+                          dialog.txtPass.Text = "pw"
+                          dialog.btnOk.PerformClick()
+                      End Sub)
+        Console.WriteLine("after withdialog")
+        Assert.That(AdminItems().Any(Function(item) item.Available), [Is].False)
+        Console.WriteLine("a1")
+        Assert.That(dialog.txtName.Text & dialog.txtPass.Text, [Is].Empty)
+        Console.WriteLine("a2")
+        Assert.That(dialog.btnOk.Enabled, [Is].False)
+    End Sub
+
+    <Test>
     Public Sub OkStaysDisabledWithABoxEmpty()
         Dim login = App.Forms.LoginForm2
         login.txtName.Text = "admin"
