@@ -35,7 +35,9 @@ Public Class LoginForm2
             frmStart.mnuViewUser.Visible = admin
             frmStart.mnuDeleteUser.Visible = admin
             frmStart.Show()
-            Me.Hide()
+            ' The program runs on while frmStart is open (My.Application shuts down after all
+            ' forms close); Log Out shows the login again as a dialog.
+            Me.Close()
         Else
             dr.Close()
             con.Close()
@@ -43,12 +45,6 @@ Public Class LoginForm2
             txtPass.Text = ""
             txtPass.Focus()
         End If
-    End Sub
-
-    Private Sub LoginForm2_VisibleChanged(sender As Object, e As System.EventArgs) Handles Me.VisibleChanged
-        ' Log Out shows this form again as a dialog; Mono leaves a form that was shown before
-        ' disabled when it comes back that way.
-        If Me.Visible Then Me.Enabled = True
     End Sub
 
     Private Sub btnCancel_Click(sender As System.Object, e As System.EventArgs) Handles btnCancel.Click

@@ -66,6 +66,7 @@ Public Class LoginTests
         Assert.That(dialog.txtName.Text & dialog.txtPass.Text, [Is].Empty)
         Console.WriteLine("a2")
         Assert.That(dialog.btnOk.Enabled, [Is].False)
+        Assert.That(App.Forms.frmStart.Enabled, [Is].True)
     End Sub
 
     <Test>
