@@ -101,7 +101,7 @@ Public Class StaffJobsTests
     End Sub
 
     ' Passes once frmDetails is mended (its Load handled, its connection and command created).
-    <Test, Category("NeedsDetails")>
+    <Test>
     Public Sub StaffAddYesOpensDetailsWithTheNewId()
         Ui.Answer = DialogResult.Yes
         Dim f = App.Forms.frmNewStaff
