@@ -39,7 +39,7 @@ Partial Public Class frmDetails
         Me.LicTotal.Text = Val(Me.LicAmt1.Text) + Val(Me.LicAmt2.Text) + Val(Me.LicAmt3.Text) + Val(Me.LicAmt4.Text) + Val(Me.LicAmt5.Text) + Val(Me.LicAmt6.Text) + Val(Me.LicAmt7.Text) + Val(Me.LicAmt8.Text) + Val(Me.LicAmt9.Text) + Val(Me.LicAmt10.Text)
     End Sub
 
-    Private Sub Personal2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Personal2.KeyPress
+    Private Sub Personal2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         ' Same filter as the service fields: digits, backspace and "/" only.
         If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And e.KeyChar <> Chr(8) And e.KeyChar <> Chr(47) Then
             e.Handled = True

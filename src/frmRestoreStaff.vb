@@ -39,12 +39,12 @@ Public Class frmRestoreStaff
     End Sub
 
     Private Sub txtSlNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSlNo.TextChanged
-        ' Restore is enabled only while the ID is in DelStaff.
+        ' Restore is enabled only while the ID is in DelStaff and not taken again in NewStaff.
         If txtSlNo.Text <> "" Then
             con.Open()
             cmd.Connection = con
             cmd.Parameters.Clear()
-            cmd.CommandText = "select * from delstaff where id=?"
+            cmd.CommandText = "select * from delstaff where id=? and id not in (select id from newstaff)"
             cmd.Parameters.AddWithValue("?", CInt(txtSlNo.Text))
             dr = cmd.ExecuteReader()
             If (dr.Read()) Then

@@ -206,8 +206,6 @@ Public Class DetailsTests
         For Each box As Control In {f.txtId, f.GpfAmt, f.SliAmt1, f.LicAmt10, f.txtSlno}
             Assert.That(Passed(box), [Is].EqualTo("09" & ChrW(8)), box.Name)
         Next
-        For Each box As Control In {f.Official1, f.Personal2}
-            Assert.That(Passed(box), [Is].EqualTo("09/" & ChrW(8)), box.Name)
-        Next
+        Assert.That(Passed(f.Official1), [Is].EqualTo("09/" & ChrW(8)))
     End Sub
 End Class

@@ -60,11 +60,8 @@ Public Class LoginTests
                           dialog.txtPass.Text = "pw"
                           dialog.btnOk.PerformClick()
                       End Sub)
-        Console.WriteLine("after withdialog")
         Assert.That(AdminItems().Any(Function(item) item.Available), [Is].False)
-        Console.WriteLine("a1")
         Assert.That(dialog.txtName.Text & dialog.txtPass.Text, [Is].Empty)
-        Console.WriteLine("a2")
         Assert.That(dialog.btnOk.Enabled, [Is].False)
         Assert.That(App.Forms.frmStart.Enabled, [Is].True)
     End Sub

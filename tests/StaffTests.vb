@@ -110,6 +110,31 @@ Public Class StaffTests
                       End Sub)
     End Sub
 
+    ' Staff > Add numbers from NewStaff alone, so a deleted highest Id is given again; Restore then
+    ' refuses that Id, which would stand twice in NewStaff.
+    <Test>
+    Public Sub RestoreRefusesAnIdTakenAgainInNewStaff()
+        Ui.Answer = DialogResult.Yes
+        Ui.WithDialog(App.Forms.frmDelStaff, Sub() App.Forms.frmStart.mnuDeleteStaff.PerformClick(),
+                      Sub()
+                          App.Forms.frmDelStaff.txtSlNo.Text = "2"
+                          App.Forms.frmDelStaff.btnDelete.PerformClick()
+                      End Sub)
+        Ui.Answer = DialogResult.No
+        Ui.WithDialog(App.Forms.frmNewStaff, Sub() App.Forms.frmStart.AddNewStaffToolStripMenuItem.PerformClick(),
+                      Sub()
+                          App.Forms.frmNewStaff.txtName.Text = "GOPI"
+                          App.Forms.frmNewStaff.cboDesi.Text = "Typist"
+                          App.Forms.frmNewStaff.btnAdd.PerformClick()
+                      End Sub)
+        Ui.WithDialog(App.Forms.frmRestoreStaff, Sub() App.Forms.frmStart.mnuRestoreStaff.PerformClick(),
+                      Sub()
+                          App.Forms.frmRestoreStaff.txtSlNo.Text = "2"
+                          Assert.That(App.Forms.frmRestoreStaff.btnRestore.Enabled, [Is].False)
+                      End Sub)
+        Assert.That(Ui.Query("select Name from NewStaff where Id=2").Rows.Cast(Of DataRow)().Select(Function(r) r(0)), [Is].EqualTo({"GOPI"}))
+    End Sub
+
     <Test>
     Public Sub EmptyOfficeNameKeepsSaveDisabled()
         Ui.Query("insert into OfficeName values(?,?)", 1, "TALUK OFFICE")
