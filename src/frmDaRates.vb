@@ -129,7 +129,7 @@ Public Class frmDaRates
             con.Close()
             txtSlno.Text = Slnumber
         Else
-            If Val((txtSlno.Text < 29)) Then
+            If Val(txtSlno.Text) < 1 Then
                 con.Open()
                 cmd.Connection = con
                 cmd.CommandText = "select * from DaRates"
@@ -380,6 +380,7 @@ Public Class frmDaRates
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         ' Whether the serial already exists decides between an update and an insert.
+        Try
         con.Open()
         cmd.Connection = con
         cmd.CommandText = "select * from DaRates where slno=? "
@@ -425,6 +426,10 @@ Public Class frmDaRates
             con.Close()
 
         End If
+        Finally
+            cmd.Parameters.Clear()
+            con.Close()
+        End Try
         ' This message is shown for both inserts and updates.
         MsgBox("The New DA Rate Added Successfully", MsgBoxStyle.Information, "DA Rate Added")
         con.Close()

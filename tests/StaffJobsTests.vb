@@ -177,22 +177,21 @@ Public Class StaffJobsTests
         Assert.That(Rows("select DaNew, OrderNo from DaRates where SlNo=4"), [Is].EqualTo({New Object() {"10", "GO 9"}}))
     End Sub
 
-    ' Serials below 29 are not loaded (txtSlno_Leave), so the existing rate here is the 30th.
     <Test>
     Public Sub DaRatesLoadsAndUpdatesAnExistingSerial()
-        Ui.Query("insert into DaRates values(?,?,?,?,?,?,?,?)", 30, "64", "70", "01/07/2012", "31/12/2012", "01/01/2013", "01/01/2014", "GO 30")
+        Ui.Query("insert into DaRates values(?,?,?,?,?,?,?,?)", 3, "64", "70", "01/07/2012", "31/12/2012", "01/01/2013", "01/01/2014", "GO 3")
         Dim f = App.Forms.frmDaRates
         Ui.WithDialog(f, Sub() App.Forms.frmStart.DARatesToolStripMenuItem.PerformClick(),
                       Sub()
                           Activate(f)
                           f.txtSlno.Focus()
-                          f.txtSlno.Text = "30"
+                          f.txtSlno.Text = "3"
                           f.txtOldDa.Focus()
-                          Assert.That({f.txtOldDa.Text, f.txtNewDa.Text, f.txtOrder.Text}, [Is].EqualTo({"64", "70", "GO 30"}))
-                          f.txtOrder.Text = "GO 30A"
+                          Assert.That({f.txtOldDa.Text, f.txtNewDa.Text, f.txtOrder.Text}, [Is].EqualTo({"64", "70", "GO 3"}))
+                          f.txtOrder.Text = "GO 3A"
                           f.btnSave.PerformClick()
                       End Sub)
-        Assert.That(Rows("select SlNo, DaNew, OrderNo from DaRates"), [Is].EqualTo({New Object() {30L, "70", "GO 30A"}}))
+        Assert.That(Rows("select SlNo, DaNew, OrderNo from DaRates"), [Is].EqualTo({New Object() {3L, "70", "GO 3A"}}))
     End Sub
 
     <Test>
