@@ -78,6 +78,7 @@ Partial Public Class frmDetails
         Dim slno As Integer
         ' With no id typed, nothing is queried and the fields keep whatever they showed before.
         If txtId.Text <> "" Then
+            Try
 
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("?", Me.txtId.Text)
@@ -418,7 +419,10 @@ Partial Public Class frmDetails
 
             con.Close()
 
-
+            Finally
+                If dr IsNot Nothing AndAlso Not dr.IsClosed Then dr.Close()
+                If con.State <> ConnectionState.Closed Then con.Close()
+            End Try
 
         End If
 

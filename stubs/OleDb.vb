@@ -181,6 +181,12 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
+        Public ReadOnly Property IsClosed As Boolean
+            Get
+                Return _inner.IsClosed
+            End Get
+        End Property
+
         Public Sub Close()
             _inner.Close()
         End Sub
