@@ -11,6 +11,7 @@ Partial Public Class frmDetails
         ' An empty number skips the query and goes straight to the same reset as a failed lookup.
         If txtId.Text <> "" Then
             con.Open()
+            Try
             cmd.Connection = con
             ' The Id is passed as a parameter rather than joined into the SQL text, so the typed
             ' number is treated only as a value.
@@ -163,6 +164,10 @@ Partial Public Class frmDetails
                 dr.Close()
                 con.Close()
             End If
+            Finally
+                If dr IsNot Nothing Then dr.Close()
+                con.Close()
+            End Try
         Else
             ' This reset must stay identical to the no-match reset above. Any field added to one
             ' list needs adding to the other.
