@@ -85,6 +85,7 @@ Partial Public Class frmDetails
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
 
         con.Open()
+        Try
         cmd.Connection = con
         cmd.CommandText = "select * from personal where id=?"
         SetParameters(Me.txtId.Text)
@@ -116,6 +117,9 @@ Partial Public Class frmDetails
             con.Close()
         Else
             dr.Close()
+            Dim tx As OleDbTransaction = con.BeginTransaction()
+            cmd.Transaction = tx
+            Try
             cmd.Connection = con
             ' Inserts carry no column list, so values must follow the table's column order
             ' exactly: id, name, designation, then the 26 personal fields, giving 29 placeholders.
@@ -135,11 +139,20 @@ Partial Public Class frmDetails
             cmd.CommandText = "insert into Deductions values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
             SetParameters(Me.txtId.Text, Me.txtName.Text, Me.txtDesignation.Text, Me.GpfNo.Text, Me.FbsNo.Text, Me.HbaNo.Text, Me.GpfAmt.Text, Me.FbsAmt.Text, Me.HbaAmt.Text, Me.GpfTotal.Text, Me.SliNO1.Text, Me.SliNO2.Text, Me.SliNO3.Text, Me.SliNO4.Text, Me.SliNO5.Text, Me.SliNO6.Text, Me.SliNO7.Text, Me.SliAmt1.Text, Me.SliAmt2.Text, Me.SliAmt3.Text, Me.SliAmt4.Text, Me.SliAmt5.Text, Me.SliAmt6.Text, Me.SliAmt7.Text, Me.GisNo.Text, Me.GisAmt.Text, Me.SliTotal.Text, Me.LicNo1.Text, Me.LicNo2.Text, Me.LicNo3.Text, Me.LicNo4.Text, Me.LicNo5.Text, Me.LicNo6.Text, Me.LicNo7.Text, Me.LicNo8.Text, Me.LicNo9.Text, Me.LicNo10.Text, Me.LicAmt1.Text, Me.LicAmt2.Text, Me.LicAmt3.Text, Me.LicAmt4.Text, Me.LicAmt5.Text, Me.LicAmt6.Text, Me.LicAmt7.Text, Me.LicAmt8.Text, Me.LicAmt9.Text, Me.LicAmt10.Text, Me.LicTotal.Text)
             cmd.ExecuteNonQuery()
+            tx.Commit()
+            Catch
+                tx.Rollback()
+                Throw
+            Finally
+                cmd.Transaction = Nothing
+            End Try
             con.Close()
         End If
-        dr.Close()
-        con.Close()
-        cmd.Parameters.Clear()
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+            cmd.Parameters.Clear()
+        End Try
         MsgBox("The Staff Details Saved Successfully", MsgBoxStyle.Information, "Staff Details Saved")
     End Sub
 
@@ -147,6 +160,7 @@ Partial Public Class frmDetails
 
         If Me.txtSlno.Text <> "" Then
             con.Open()
+            Try
             cmd.Connection = con
             cmd.CommandText = "select * from service where id=? and SlNo=?"
             SetParameters(Me.txtId.Text, Me.txtSlno.Text)
@@ -168,6 +182,10 @@ Partial Public Class frmDetails
                 SetParameters(Me.txtId.Text, Me.txtName.Text, Me.txtDesignation.Text, Me.txtSlno.Text, Me.Service1.Text, Me.Service2.Text, Me.Service3.Text, Me.Service4.Text, Me.Service5.Text)
                 cmd.ExecuteNonQuery()
             End If
+            Finally
+                If dr IsNot Nothing Then dr.Close()
+                con.Close()
+            End Try
         End If
         MsgBox("The Service Details Added Successfully", MsgBoxStyle.Information, "Service Details Saved")
         con.Close()

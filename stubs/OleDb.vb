@@ -52,6 +52,10 @@ Namespace Global.System.Data.OleDb
             _inner = connection
         End Sub
 
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction(Inner.BeginTransaction())
+        End Function
+
         Public Sub Close()
             If _inner IsNot Nothing Then
                 _inner.Dispose()
@@ -78,6 +82,22 @@ Namespace Global.System.Data.OleDb
         End Function
     End Class
 
+    Public Class OleDbTransaction
+        Friend ReadOnly Inner As Global.Mono.Data.Sqlite.SqliteTransaction
+
+        Friend Sub New(ByVal inner As Global.Mono.Data.Sqlite.SqliteTransaction)
+            Me.Inner = inner
+        End Sub
+
+        Public Sub Commit()
+            Inner.Commit()
+        End Sub
+
+        Public Sub Rollback()
+            Inner.Rollback()
+        End Sub
+    End Class
+
     Public Class OleDbParameter
         Public Property ParameterName As String
         Public Property Value As Object
@@ -98,6 +118,7 @@ Namespace Global.System.Data.OleDb
 
         Public Property CommandText As String
         Public Property Connection As OleDbConnection
+        Public Property Transaction As OleDbTransaction
         Public ReadOnly Property Parameters As New OleDbParameterCollection
 
         Public Sub New()
@@ -136,6 +157,7 @@ Namespace Global.System.Data.OleDb
                 i += 1
             End While
             Dim command As New Global.Mono.Data.Sqlite.SqliteCommand(sql.ToString(), Connection.Inner)
+            If Transaction IsNot Nothing Then command.Transaction = Transaction.Inner
             For Each parameter As OleDbParameter In Parameters
                 command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter() With {.Value = If(parameter.Value, Global.System.DBNull.Value)})
             Next
