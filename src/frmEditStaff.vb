@@ -42,13 +42,14 @@ Public Class frmEditStaff
 
     Private Sub txtSlNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSlNo.TextChanged
         If txtSlNo.Text <> "" Then
+            Dim id As Integer = CInt(txtSlNo.Text)
             con.Open()
             cmd.Connection = con
             ' cmd is shared with the save handler, so leftover parameters must be cleared or they
             ' would bind to the wrong placeholders.
             cmd.Parameters.Clear()
             cmd.CommandText = "select * from newstaff where id=?"
-            cmd.Parameters.AddWithValue("?", CInt(txtSlNo.Text))
+            cmd.Parameters.AddWithValue("?", id)
             dr = cmd.ExecuteReader()
             If (dr.Read()) Then
                 txtName.Text = CStr(dr("name"))

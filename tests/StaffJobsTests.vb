@@ -148,6 +148,10 @@ Public Class StaffJobsTests
                           f.txtSlNo.Text = "9"
                           Assert.That({f.txtName.Text, f.cboDesi.Text}, [Is].EqualTo({"", "--- Select ---"}))
                           Assert.That(f.txtName.Enabled Or f.cboDesi.Enabled Or f.btnDelete.Enabled, [Is].False)
+                          ' Pasted text that is not a number throws, and leaves the connection closed.
+                          Assert.Throws(Of InvalidCastException)(Sub() f.txtSlNo.Text = "3a")
+                          f.txtSlNo.Text = "3"
+                          Assert.That(f.txtName.Text, [Is].EqualTo("Asha"))
                       End Sub)
     End Sub
 
