@@ -15,6 +15,7 @@ Public Class frmStart
     ''' </summary>
     Private Sub frmStart_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         con.Open()
+        Try
         cmd.Connection = con
         cmd.CommandText = "select * from officename where slno= 1"
         dr = cmd.ExecuteReader
@@ -35,6 +36,10 @@ Public Class frmStart
             con.Close()
             lblofficeName.Focus()
         End If
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+        End Try
 
     End Sub
     Private Sub frmStart_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -43,6 +48,7 @@ Public Class frmStart
         ' scrolls in from offscreen.
         Label2.Left = 1500
         con.Open()
+        Try
         cmd.Connection = con
         cmd.CommandText = "select * from officename where slno= 1"
         dr = cmd.ExecuteReader
@@ -59,6 +65,10 @@ Public Class frmStart
             con.Close()
             lblofficeName.Focus()
         End If
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+        End Try
 
     End Sub
 
