@@ -6,6 +6,7 @@ Public Class frmViewFamily
 
     Private Sub frmViewFamily_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.FamilyTableAdapter.Fill(Me.StaffDetailsDataSet6.Family)
+        Try
         con.Open()
         cmd.Connection = con
         cmd.CommandText = "select * from officename where slno= 1"
@@ -23,6 +24,10 @@ Public Class frmViewFamily
             con.Close() 'Close connection
             lblofficeName.Focus()
         End If
+        Finally
+            If dr IsNot Nothing Then dr.Close() 'To close data reader
+            con.Close() 'Close connection
+        End Try
 
     End Sub
 
