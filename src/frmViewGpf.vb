@@ -12,6 +12,7 @@ Public Class frmViewGpf
         ' them.
         Me.DeductionsTableAdapter.Fill(Me.StaffDetailsDataSet10.Deductions)
 
+        Try
         con.Open()
         cmd.Connection = con
         cmd.CommandText = "select * from officename where slno= 1"
@@ -30,6 +31,10 @@ Public Class frmViewGpf
             con.Close()
             lblofficeName.Focus()
         End If
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+        End Try
 
     End Sub
 
