@@ -11,6 +11,7 @@ Public Class frmViewOfficial
         con.Open()
         cmd.Connection = con
         cmd.CommandText = "select * from officename where slno= 1"
+        Try
         dr = cmd.ExecuteReader
         ' With no row for slno 1 the header keeps a fixed text; both branches close the reader
         ' before the connection.
@@ -25,6 +26,10 @@ Public Class frmViewOfficial
             con.Close()
             Me.lblofficeName.Focus()
         End If
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+        End Try
     End Sub
 
    
