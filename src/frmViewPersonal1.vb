@@ -9,6 +9,7 @@ Public Class frmViewPersonal1
 
     Private Sub frmViewPersonal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.PersonalTableAdapter.Fill(Me.StaffDetailsDataSet4.Personal)
+        Try
         con.Open()
 
         cmd.Connection = con
@@ -32,6 +33,10 @@ Public Class frmViewPersonal1
             con.Close()
             lblofficeName.Focus()
         End If
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+        End Try
 
     End Sub
 
