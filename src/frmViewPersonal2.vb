@@ -9,6 +9,7 @@ Public Class frmViewPersonal2
         ' Loads the Personal table the grid is bound to; ClearBeforeFill replaces earlier rows.
         Me.PersonalTableAdapter.Fill(Me.StaffDetailsDataSet5.Personal)
 
+        Try
         con.Open()
         cmd.Connection = con
         cmd.CommandText = "select * from officename where slno= 1"
@@ -26,6 +27,10 @@ Public Class frmViewPersonal2
             con.Close()
             lblofficeName.Focus()
         End If
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+        End Try
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
