@@ -12,6 +12,7 @@ Public Class frmViewSli
 
         Me.DeductionsTableAdapter.Fill(Me.StaffDetailsDataSet12.Deductions)
 
+        Try
         con.Open()
         cmd.Connection = con
         cmd.CommandText = "select * from officename where slno= 1"
@@ -28,6 +29,10 @@ Public Class frmViewSli
             con.Close()
             lblofficeName.Focus()
         End If
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+        End Try
 
     End Sub
 
