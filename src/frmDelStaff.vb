@@ -43,11 +43,12 @@ Public Class frmDelStaff
         ' The name and designation are only shown; Delete is enabled only while the ID is in
         ' NewStaff.
         If txtSlNo.Text <> "" Then
+            Dim id As Integer = CInt(txtSlNo.Text)
             con.Open()
             cmd.Connection = con
             cmd.Parameters.Clear()
             cmd.CommandText = "select * from newstaff where id=?"
-            cmd.Parameters.AddWithValue("?", CInt(txtSlNo.Text))
+            cmd.Parameters.AddWithValue("?", id)
             dr = cmd.ExecuteReader()
             If (dr.Read()) Then
                 txtName.Text = CStr(dr("name"))

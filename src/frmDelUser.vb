@@ -31,11 +31,12 @@ Public Class frmDelUser
 
     Private Sub txtSlNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSlNo.TextChanged
         If txtSlNo.Text <> "" Then
+            Dim id As Integer = CInt(txtSlNo.Text)
             con.Open()
             cmd.Connection = con
             cmd.Parameters.Clear()
             cmd.CommandText = "select * from username where slno=?"
-            cmd.Parameters.AddWithValue("?", CInt(txtSlNo.Text))
+            cmd.Parameters.AddWithValue("?", id)
             dr = cmd.ExecuteReader()
             cmd.Parameters.Clear()
             If (dr.Read()) Then

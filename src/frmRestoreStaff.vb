@@ -41,11 +41,12 @@ Public Class frmRestoreStaff
     Private Sub txtSlNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSlNo.TextChanged
         ' Restore is enabled only while the ID is in DelStaff and not taken again in NewStaff.
         If txtSlNo.Text <> "" Then
+            Dim id As Integer = CInt(txtSlNo.Text)
             con.Open()
             cmd.Connection = con
             cmd.Parameters.Clear()
             cmd.CommandText = "select * from delstaff where id=? and id not in (select id from newstaff)"
-            cmd.Parameters.AddWithValue("?", CInt(txtSlNo.Text))
+            cmd.Parameters.AddWithValue("?", id)
             dr = cmd.ExecuteReader()
             If (dr.Read()) Then
                 txtName.Text = CStr(dr("name"))
