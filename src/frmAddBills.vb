@@ -108,6 +108,7 @@ Public Class frmAddBills
         'Please Focus Text Box
         txtBillNo.Focus()
         Dim OfficeName As String
+        Try
         con.Open()
         cmd.Connection = con
         ' The office name comes from the row with slno 1. When that row is absent, the label falls
@@ -126,6 +127,10 @@ Public Class frmAddBills
             con.Close()
             lblOfficeName.Focus()
         End If
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+        End Try
     End Sub
     'Exit Form by Esc Key pressed..
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click

@@ -40,6 +40,7 @@ Partial Public Class frmDetails
         Personal1.Text = "MALE"
         Personal12.Text = "MARRIED"
 
+        Try
         con.Open()
         cmd.Connection = con
         ' The banner text comes from the officename row with slno 1 when that row exists.
@@ -58,6 +59,10 @@ Partial Public Class frmDetails
             lblOfficeName.Focus()
 
         End If
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+        End Try
     End Sub
 
     Private Sub txtId_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtId.KeyPress

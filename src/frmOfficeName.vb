@@ -9,6 +9,7 @@ Public Class frmOfficeName
     Dim dr As OleDb.OleDbDataReader
 
     Private Sub frmOfficeName_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
         con.Open()
         cmd.Connection = con
         ' Only the row with slno 1 holds the name that the headings show.
@@ -23,6 +24,10 @@ Public Class frmOfficeName
             dr.Close()
             con.Close()
         End If
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+        End Try
         txtName.Focus()
     End Sub
 

@@ -34,6 +34,7 @@ Public Class frmViewBills
             dgvBillDetails.DataSource = Nothing
         End If
 
+        Try
         con.Open()
         cmd.Connection = con
         cmd.CommandText = "select * from officename where slno= 1"
@@ -49,6 +50,10 @@ Public Class frmViewBills
             con.Close()
             lblOfficeName.Focus()
         End If
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+        End Try
     End Sub
 
     Private Sub cboYear_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboYear.SelectedIndexChanged

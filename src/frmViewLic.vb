@@ -8,6 +8,7 @@ Public Class frmViewLic
     Private Sub frmViewLic_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Grid rows come from the table adapter, not from the connection opened below.
         Me.DeductionsTableAdapter.Fill(Me.StaffDetailsDataSet13.Deductions)
+        Try
         con.Open()
         cmd.Connection = con
         cmd.CommandText = ("select * from officename where slno= 1")
@@ -26,6 +27,10 @@ Public Class frmViewLic
             con.Close()
             lblofficeName.Focus()
         End If
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+        End Try
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click

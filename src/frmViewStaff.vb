@@ -7,6 +7,7 @@ Public Class frmViewStaff
 
     Private Sub frmViewStaff_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.NewStaffTableAdapter.Fill(Me.StaffDetailsDataSet2.NewStaff)
+        Try
         con.Open()
         cmd.Connection = con
         ' Only the row with slno 1 supplies the heading; without it the default address is shown.
@@ -23,6 +24,10 @@ Public Class frmViewStaff
             con.Close()
             lblofficeName.Focus()
         End If
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+        End Try
 
     End Sub
 
