@@ -530,6 +530,7 @@ Public Class frmAddBills
         End If
         '======================================================
         'Last Second Slno2 Updation---GOOD JOB
+        Try
         con.Open()
         cmd.Connection = con
             ' Slno_check Finding valid entry for editing
@@ -619,6 +620,10 @@ Public Class frmAddBills
             txtSlno.Text = Slno_2
             'GO TO FOCUS...
             txtBillNo.Focus()
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+        End Try
             '-----------------------------------------------
             '-----------------------------------------------
             con.Open()

@@ -18,6 +18,7 @@ Public Class frmAddUser
 
     Private Sub btnAdd_Click(sender As System.Object, e As System.EventArgs) Handles btnAdd.Click
         Dim slno As Integer
+        Try
         con.Open()
         cmd.Connection = con
         ' A user name is taken only once, so that the login finds one user for it.
@@ -65,6 +66,10 @@ Public Class frmAddUser
         cmd.ExecuteNonQuery()
         cmd.Parameters.Clear()
         con.Close()
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+        End Try
         MsgBox("The New User Added Successfully", MsgBoxStyle.Information, "User Added")
         txtName.Text = ""
         txtPass.Text = ""

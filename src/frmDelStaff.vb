@@ -80,6 +80,7 @@ Public Class frmDelStaff
         Dim msgbs As String
         msgbs = MsgBox("Do You Want To Delete The Staff " & txtName.Text & "...?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Delete Staff")
         If msgbs = vbYes Then
+            Try
             con.Open()
             cmd.Connection = con
             cmd.Parameters.Clear()
@@ -97,6 +98,9 @@ Public Class frmDelStaff
             da.Fill(ds)
             dgvNewStaff.DataSource = ds.Tables(0)
             con.Close()
+            Finally
+                con.Close()
+            End Try
             ' The ID is gone from NewStaff, so clearing it also disables Delete.
             txtSlNo.Text = ""
             txtSlNo.Focus()

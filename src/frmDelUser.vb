@@ -62,6 +62,7 @@ Public Class frmDelUser
         Dim msgbs As String
         msgbs = MsgBox("Do You Want To Really Delete The User " & txtName.Text & "...?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Delete User")
         If msgbs = vbYes Then
+            Try
             con.Open()
             cmd.Connection = con
             cmd.Parameters.Clear()
@@ -70,6 +71,9 @@ Public Class frmDelUser
             cmd.ExecuteNonQuery()
             cmd.Parameters.Clear()
             con.Close()
+            Finally
+                con.Close()
+            End Try
             Me.UsernameTableAdapter.Fill(Me.StaffDetailsDataSet22.Username)
             ' Clearing the SlNo raises TextChanged, which empties the name and disables Delete.
             txtSlNo.Text = ""

@@ -93,6 +93,7 @@ Public Class frmEditStaff
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        Try
         con.Open()
         cmd.Connection = con
         cmd.Parameters.Clear()
@@ -119,6 +120,9 @@ Public Class frmEditStaff
         da.Fill(ds)
         dgvNewStaff.DataSource = ds.Tables(0)
         con.Close()
+        Finally
+            con.Close()
+        End Try
         MsgBox("The Data Saved Successfully", MsgBoxStyle.Information, "Staff Saved")
     End Sub
 

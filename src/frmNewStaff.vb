@@ -75,6 +75,7 @@ Public Class frmNewStaff
     Private Sub btnAdd_Click(sender As System.Object, e As System.EventArgs) Handles btnAdd.Click
         Dim id, slno As Integer
         id = txtSlNo.Text
+        Try
         con.Open()
         cmd.Connection = con
         ' With no column list, the values fill the table's columns in stored order (Id, Name,
@@ -93,6 +94,9 @@ Public Class frmNewStaff
         da.Fill(ds)
         dgvNewStaff.DataSource = ds.Tables(0)
         con.Close()
+        Finally
+            con.Close()
+        End Try
         Dim msgbs As String
         ' Either answer recomputes the next id and clears the inputs. Yes also opens the details
         ' form for the id just inserted.

@@ -45,6 +45,7 @@ Public Class frmOfficeName
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Try
         con.Open()
         cmd.Connection = con
         cmd.CommandText = "select * from officename where slno= 1"
@@ -62,6 +63,10 @@ Public Class frmOfficeName
         cmd.ExecuteNonQuery()
         cmd.Parameters.Clear()
         con.Close()
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            con.Close()
+        End Try
         MsgBox("The Name of Office Saved Successfully", MsgBoxStyle.Information, "Saved")
     End Sub
 End Class

@@ -70,6 +70,7 @@ Public Class frmRestoreStaff
     End Sub
 
     Private Sub btnRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRestore.Click
+        Try
         con.Open()
         cmd.Connection = con
         cmd.Parameters.Clear()
@@ -85,6 +86,9 @@ Public Class frmRestoreStaff
         da.Fill(ds)
         dgvDelStaff.DataSource = ds.Tables(0)
         con.Close()
+        Finally
+            con.Close()
+        End Try
         ' The ID is gone from DelStaff, so clearing it also disables Restore.
         txtSlNo.Text = ""
         txtSlNo.Focus()
