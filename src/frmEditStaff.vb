@@ -8,12 +8,12 @@ Public Class frmEditStaff
     Dim con As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Zendatix\Staff Details\StaffDetails.mdb")
     Dim cmd As New OleDbCommand
     Dim dr As OleDbDataReader
-    Private Sub frmDelStaff_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmEditStaff_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         txtSlNo.Focus()
 
     End Sub
 
-    Private Sub frmDelStaff_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmEditStaff_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.NewStaffTableAdapter.Fill(Me.StaffDetailsDataSet17.NewStaff)
         ' The first list item is a placeholder meaning no designation is chosen.
         cboDesi.Text = "--- Select ---"

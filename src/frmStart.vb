@@ -146,17 +146,17 @@ Public Class frmStart
     Private Sub FindToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindToolStripMenuItem.Click
         frmFindStaff.ShowDialog()
     End Sub
-    Private Sub DeleteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDeleteStaff.Click
+    Private Sub mnuDeleteStaff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDeleteStaff.Click
         frmDelStaff.ShowDialog()
     End Sub
-    Private Sub RestoreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRestoreStaff.Click
+    Private Sub mnuRestoreStaff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRestoreStaff.Click
         frmRestoreStaff.ShowDialog()
     End Sub
-    Private Sub AddUserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAddUser.Click
+    Private Sub mnuAddUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAddUser.Click
         frmAddUser.ShowDialog()
     End Sub
 
-    Private Sub DeleteToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuViewUser.Click
+    Private Sub mnuViewUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuViewUser.Click
         frmViewUser.ShowDialog()
     End Sub
 

@@ -7,7 +7,7 @@ Public Class frmViewPersonal1
     Dim cmd As New OleDbCommand
     Dim dr As OleDbDataReader
 
-    Private Sub frmViewPersonal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmViewPersonal1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.PersonalTableAdapter.Fill(Me.StaffDetailsDataSet4.Personal)
         Try
         con.Open()
