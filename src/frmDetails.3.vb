@@ -69,7 +69,7 @@ Partial Public Class frmDetails
         ' Only the digits 0 to 9 and backspace get through. Every other key is swallowed, Enter
         ' included.
         If (e.KeyChar < ChrW(48) Or e.KeyChar > ChrW(57)) And e.KeyChar <> ChrW(8) Then
-            e.Handled = CBool(1)
+            e.Handled = True
         End If
         ' Enter was already marked handled above, so it is never typed into the box. The focus
         ' still moves on to the personal tab.
