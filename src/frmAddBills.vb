@@ -107,7 +107,6 @@ Public Class frmAddBills
         txtSlno.Text = Slno_2
         'Please Focus Text Box
         txtBillNo.Focus()
-        Dim OfficeName As String
         Try
         con.Open()
         cmd.Connection = con
@@ -116,8 +115,7 @@ Public Class frmAddBills
         cmd.CommandText = "select * from officename where slno= 1"
         dr = cmd.ExecuteReader
         If dr.Read = True Then
-            OfficeName = dr("name")
-            lblOfficeName.Text = OfficeName
+            lblOfficeName.Text = dr("name")
             dr.Close()
             con.Close()
             lblOfficeName.Focus()
