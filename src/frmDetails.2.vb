@@ -1,4 +1,0 @@
-Partial Public Class frmDetails
-    Inherits System.Windows.Forms.Form
-
-End Class
